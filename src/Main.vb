@@ -77,6 +77,7 @@ Public Class Main
             Me.Enabled = False
             If (Edit_Contact.ShowDialog() = Windows.Forms.DialogResult.OK) Then
                 Me.Enabled = True
+                Update_Contact_Box()
             End If
         End If
     End Sub
@@ -225,7 +226,9 @@ Public Class Main
         Dim c_list As New List(Of String)
         Dim t_list As New List(Of String)
         ' Lists are not cleared first, so opening a file appends to what is loaded. The fill loops
-        ' then start from the first contact and task in the lists.
+        ' then walk only the contacts and tasks this file added.
+        Dim first_contact As Integer = my_contacts.Count
+        Dim first_task As Integer = my_tasks.Count
         Dim stream As IO.Stream = ofd.OpenFile()
         If stream IsNot Nothing Then
             Using sr As New IO.StreamReader(stream)
@@ -260,7 +263,7 @@ Public Class Main
         ' s walks c_list in steps of 15, so contact k reads indexes 15k to 15k+14. The field order
         ' must match the write order in Save_Click exactly.
         Dim s As Integer = 0
-        For Each o In my_contacts
+        For Each o In my_contacts.GetRange(first_contact, my_contacts.Count - first_contact)
             With o
                 .first_name = c_list.Item(s)
                 s += 1
@@ -295,7 +298,7 @@ Public Class Main
             End With
         Next
         Dim r As Integer = 0
-        For Each o In my_tasks
+        For Each o In my_tasks.GetRange(first_task, my_tasks.Count - first_task)
             With o
                 .time = t_list.Item(r)
                 r += 1
@@ -512,6 +515,7 @@ Public Class Main
         ' back into slot chosen.
         If edited Then
             my_contacts(chosen) = saved_contact
+            Update_Contact_Box()
             edited = False
         End If
     End Sub
