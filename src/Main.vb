@@ -74,6 +74,7 @@ Public Class Main
         If (contactListBox.Items.Count > 0) And (contactListBox.SelectedItem <> "") Then
             ' chosen is set before the dialog opens.
             chosen = contactListBox.SelectedIndex
+            cundo = False ' a redo would remove at the new chosen
             Me.Enabled = False
             If (Edit_Contact.ShowDialog() = Windows.Forms.DialogResult.OK) Then
                 Me.Enabled = True
@@ -102,10 +103,15 @@ Public Class Main
     ''' <param name="e">Event args</param>
     ''' <remarks></remarks>
     Private Sub Book_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BookToolStripMenuItem.Click
-        ' Only the lists are cleared. The undo markers and the last-file path are left as they
-        ' are.
+        ' The lists and the undo markers are cleared, as nothing is left to restore into. The
+        ' last-file path is left as it is.
         my_contacts.Clear()
         my_tasks.Clear()
+        cdeleted = False
+        tdeleted = False
+        edited = False
+        cundo = False
+        tundo = False
         Update_Contact_Box()
         Update_Task_Box()
     End Sub
@@ -445,6 +451,7 @@ Public Class Main
                 my_contacts.RemoveAt(chosen)
                 Update_Contact_Box()
                 cdeleted = True
+                cundo = False ' a new delete ends the redo of the last undo
             End If
         End If
 
@@ -463,10 +470,10 @@ Public Class Main
                 ' position.
                 Dim selectedTaskName = taskListBox.SelectedItem.ToString()
                 Dim counter As Integer = 0
-                ' The last task with a matching name wins, and the search covers tasks on every
-                ' date, not only those shown. ctaski ends as an index into my_tasks.
+                ' The last task shown on the picked date with a matching name wins. ctaski ends as
+                ' an index into my_tasks.
                 For Each o In my_tasks
-                    If o.name = selectedTaskName Then
+                    If o.name = selectedTaskName And o.time = TaskDatePicker.Value.Date Then
                         ctask = CType(o, Task)
                         ctaski = counter
                     End If
@@ -477,6 +484,7 @@ Public Class Main
                 my_tasks.RemoveAt(ctaski)
                 Update_Task_Box()
                 tdeleted = True
+                tundo = False ' a new delete ends the redo of the last undo
             End If
         End If
     End Sub
@@ -599,9 +607,9 @@ Public Class Main
             Dim selectedTaskName = taskListBox.SelectedItem.ToString()
             Dim counter As Integer = 0
             ' ctask and ctaski are set to the selected task before the dialog opens. With
-            ' duplicate names, the last match is used.
+            ' duplicate names on the picked date, the last match is used.
             For Each o In my_tasks
-                If o.name = selectedTaskName Then
+                If o.name = selectedTaskName And o.time = TaskDatePicker.Value.Date Then
                     ctask = CType(o, Task)
                     ctaski = counter
                 End If

@@ -201,27 +201,43 @@ Public Class MainTests
         Assert.Equal(3, main.my_contacts.Count)
         main.RedoToolStripMenuItem.PerformClick()
         Assert.Equal({"Bob Ray", "Cy Young"}, Contact_Names())
+
+        ' A delete or an edit after an undo leaves nothing to redo.
+        main.UndoToolStripMenuItem.PerformClick()
+        main.contactListBox.SelectedIndex = 0
+        Press_Delete(main.contactListBox)
+        main.RedoToolStripMenuItem.PerformClick()
+        Assert.Equal({"Ann Lee", "Cy Young"}, Contact_Names())
+        main.UndoToolStripMenuItem.PerformClick()
+        Edit_First_Name(2, "Al")
+        main.RedoToolStripMenuItem.PerformClick()
+        Assert.Equal({"Bob Ray", "Ann Lee", "Al Young"}, Contact_Names())
     End Sub
 
     <Fact>
     Public Sub Delete_key_removes_a_task_and_undo_puts_it_back_in_its_place()
-        Open_Book({}, {New_Task("Call", Date.Today), New_Task("Pay", Date.Today.AddDays(1)), New_Task("Meet", Date.Today)})
+        Open_Book({}, {New_Task("Call", Date.Today), New_Task("Call", Date.Today.AddDays(1)), New_Task("Meet", Date.Today)})
         main.taskListBox.SelectedIndex = 0
         Press_Delete(main.taskListBox)
         Assert.Equal({"Meet"}, Task_Names())
         main.UndoToolStripMenuItem.PerformClick()
-        Assert.Equal({"Call", "Pay", "Meet"}, main.my_tasks.Cast(Of Task).Select(Function(t) t.name))
+        Assert.Equal({Date.Today, Date.Today.AddDays(1), Date.Today}, main.my_tasks.Cast(Of Task).Select(Function(t) t.time))
         main.RedoToolStripMenuItem.PerformClick()
         Assert.Equal({"Meet"}, Task_Names())
     End Sub
 
     <Fact>
     Public Sub New_profile_empties_both_lists()
-        Open_Book({New_Contact("Bob", "Ray")}, {New_Task("Call", Date.Today)})
+        Open_Book({New_Contact("Bob", "Ray"), New_Contact("Ann", "Lee")}, {New_Task("Call", Date.Today)})
+        main.contactListBox.SelectedIndex = 1
+        Press_Delete(main.contactListBox)
         main.BookToolStripMenuItem.PerformClick()
         Assert.Empty(Contact_Names())
         Assert.Empty(Task_Names())
         Assert.Empty(main.my_tasks)
+        ' A delete made before the book was emptied is not undone into it.
+        main.UndoToolStripMenuItem.PerformClick()
+        Assert.Empty(main.my_contacts)
     End Sub
 
     <Fact>
@@ -350,7 +366,7 @@ Public Class MainTests
 
     <Fact>
     Public Sub Edit_task_shows_its_fields_and_keeps_its_date()
-        Open_Book({}, {New_Task("Call", Date.Today), New_Task("Pay", Date.Today)})
+        Open_Book({}, {New_Task("Call", Date.Today), New_Task("Pay", Date.Today), New_Task("Pay", Date.Today.AddDays(1))})
         main.taskListBox.SelectedIndex = 1
         When_Shown(Of Edit_Task)(Sub(f)
                                      Assert.Equal({"Pay", "Pay notes", "High"}, {f.nameTextBox.Text, f.descriptionTextBox.Text, f.priorityTextBox.Text})
