@@ -199,9 +199,9 @@ Public Class Main
                 ' WriteAllText creates or empties the file before the StreamWriter opens it at the
                 ' same literal path.
                 File.WriteAllText("C:\Temp\bwtemp.txt", "")
-                Dim bwsr As New StreamWriter("C:\Temp\bwtemp.txt")
-                bwsr.Write(sfd.FileName)
-                bwsr.Close()
+                Dim bwsw As New StreamWriter("C:\Temp\bwtemp.txt")
+                bwsw.Write(sfd.FileName)
+                bwsw.Close()
             End If
         End If
     End Sub
@@ -319,9 +319,9 @@ Public Class Main
         Update_Contact_Box()
         Update_Task_Box()
         File.WriteAllText(save, "")
-        Dim sr2 As New StreamWriter(save)
-        sr2.WriteLine(ofd.FileName)
-        sr2.Close()
+        Dim bwsw As New StreamWriter(save)
+        bwsw.WriteLine(ofd.FileName)
+        bwsw.Close()
     End Sub
 
     ''' <summary>
