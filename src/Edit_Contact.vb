@@ -50,7 +50,7 @@ Public Class Edit_Contact
 
     Private Sub Edit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'fill the TextBoxes with the contact chosen on the Main form
-        Dim work_contact As New Contact
+        Dim work_contact As Contact
         ' Main.chosen must point at an existing entry before this form loads. OK writes back to
         ' the same index.
         work_contact = Main.my_contacts(Main.chosen)

@@ -447,7 +447,7 @@ Public Class Main
                 chosen = contactListBox.SelectedIndex
                 ' The list box is filled from my_contacts in order, so its selected index is also
                 ' the index in my_contacts.
-                saved_contact = CType(my_contacts(chosen), Contact)
+                saved_contact = my_contacts(chosen)
                 my_contacts.RemoveAt(chosen)
                 Update_Contact_Box()
                 cdeleted = True
@@ -474,7 +474,7 @@ Public Class Main
                 ' an index into my_tasks.
                 For Each o In my_tasks
                     If o.name = selectedTaskName And o.time = TaskDatePicker.Value.Date Then
-                        ctask = CType(o, Task)
+                        ctask = o
                         ctaski = counter
                     End If
                     counter = counter + 1
@@ -610,7 +610,7 @@ Public Class Main
             ' duplicate names on the picked date, the last match is used.
             For Each o In my_tasks
                 If o.name = selectedTaskName And o.time = TaskDatePicker.Value.Date Then
-                    ctask = CType(o, Task)
+                    ctask = o
                     ctaski = counter
                 End If
                 counter = counter + 1
