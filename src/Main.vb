@@ -19,8 +19,7 @@ Public Class Main
     ''' </summary>
     Public ctaski As Integer ' save current task index
     ''' <summary>
-    ''' This file holds the full path of the last file saved or opened. Save_Click writes the same
-    ''' path as a literal, so both must change together.
+    ''' This file holds the full path of the last file saved or opened.
     ''' </summary>
     Dim save As String = "C:\Temp\bwtemp.txt" ' save location for bwtemp text file
     ''' <summary>
@@ -196,10 +195,9 @@ Public Class Main
 
                 End Using
                 stream.Close()
-                ' WriteAllText creates or empties the file before the StreamWriter opens it at the
-                ' same literal path.
-                File.WriteAllText("C:\Temp\bwtemp.txt", "")
-                Dim bwsw As New StreamWriter("C:\Temp\bwtemp.txt")
+                ' WriteAllText creates or empties the file before the StreamWriter opens it.
+                File.WriteAllText(save, "")
+                Dim bwsw As New StreamWriter(save)
                 bwsw.Write(sfd.FileName)
                 bwsw.Close()
             End If
